@@ -14,6 +14,20 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub AboutMenuShowsAboutUntilClosed()
+        Forms.frmMain.mnuAboutSoftware.PerformClick()
+        Dim about As AccessControl2.frmAboutSoftware = Forms.frmAboutSoftware
+        Assert.True(about.Visible)
+        Assert.False(Forms.frmMain.Enabled)
+        Assert.Equal(6, about.txtAboutSoftware.Lines.Length)
+        Assert.Equal("       -دارای قابلیت تغییر زمان فعال بودن رله", about.txtAboutSoftware.Lines(4))
+        Assert.Contains("نسخه 1.2.1", about.txtCopyRight.Text)
+        about.btnClose.PerformClick()
+        Assert.True(about.IsDisposed)
+        Assert.True(Forms.frmMain.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub RelayActiveTimeReachesBoard()
         Dim board As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
         board.Start()
