@@ -9,7 +9,7 @@ Public Class frmMain
     End Sub
 
     Public Sub WriteRelayActiveTime(ByVal milliseconds As Integer)
-        ' Sends "RELAYTIME <milliseconds>" to the board and shows its one-line reply in the status line.
+        ' Sends "RELAYTIME <milliseconds>" to the board and shows the outcome in the status line.
         Try
             Using client As New System.Net.Sockets.TcpClient(My.Settings.DeviceAddress, My.Settings.DevicePort)
                 Dim writer As New System.IO.StreamWriter(client.GetStream())

@@ -27,36 +27,48 @@ Public Class FormTests
         Assert.True(Forms.frmMain.Enabled)
     End Sub
 
-    <Fact>
-    Public Sub RelayActiveTimeReachesBoard()
+    ' Stands in for the board on a free port, answers one connection with reply and gives back the line it received.
+    Private Function StartBoard(ByVal reply As String) As System.Threading.Tasks.Task(Of String)
         Dim board As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
         board.Start()
         AccessControl2.My.MySettings.Default("DevicePort") = CType(board.LocalEndpoint, System.Net.IPEndPoint).Port
-        Dim received As String = Nothing
-        Dim boardTask = System.Threading.Tasks.Task.Run(
-            Sub()
+        Return System.Threading.Tasks.Task.Run(
+            Function()
                 Using client = board.AcceptTcpClient()
-                    received = New System.IO.StreamReader(client.GetStream()).ReadLine()
+                    Dim received = New System.IO.StreamReader(client.GetStream()).ReadLine()
                     Dim writer As New System.IO.StreamWriter(client.GetStream())
-                    writer.WriteLine("OK")
+                    writer.WriteLine(reply)
                     writer.Flush()
+                    board.Stop()
+                    Return received
                 End Using
-            End Sub)
+            End Function)
+    End Function
+
+    <Fact>
+    Public Sub RelayActiveTimeReachesBoard()
+        Dim board = StartBoard("OK")
         Forms.frmMain.mnuSetting.PerformClick()
         Dim setting As AccessControl2.frmSetting = Forms.frmSetting
         setting.nudTime.Value = 5
         setting.btnReadRelayActiveTime.PerformClick()
-        boardTask.Wait()
-        board.Stop()
-        Assert.Equal("RELAYTIME 5000", received)
+        Assert.Equal("RELAYTIME 5000", board.Result)
         Assert.Equal("زمان فعال بودن رله تنظیم شد", Forms.frmMain.lblStatus.Text)
         Assert.True(setting.IsDisposed)
         Assert.True(Forms.frmMain.Enabled)
 
-        ' Nothing listens on the board's port now.
+        ' The board has stopped listening, so it can't be reached now.
         Forms.frmMain.mnuSetting.PerformClick()
         Forms.frmSetting.btnReadRelayActiveTime.PerformClick()
         Assert.Equal("ارتباط با دستگاه برقرار نشد", Forms.frmMain.lblStatus.Text)
         Assert.True(Forms.frmMain.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub RelayActiveTimeRefusedByBoard()
+        Dim board = StartBoard("ERR")
+        Forms.frmMain.WriteRelayActiveTime(3000)
+        board.Wait()
+        Assert.Equal("دستگاه تنظیم را نپذیرفت", Forms.frmMain.lblStatus.Text)
     End Sub
 End Class
