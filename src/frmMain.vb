@@ -21,9 +21,7 @@ Public Class frmMain
                     lblStatus.Text = "دستگاه تنظیم را نپذیرفت"
                 End If
             End Using
-        Catch ex As System.Net.Sockets.SocketException
-            lblStatus.Text = "ارتباط با دستگاه برقرار نشد"
-        Catch ex As System.IO.IOException
+        Catch ex As System.Exception When TypeOf ex Is System.Net.Sockets.SocketException OrElse TypeOf ex Is System.IO.IOException
             lblStatus.Text = "ارتباط با دستگاه برقرار نشد"
         End Try
     End Sub
