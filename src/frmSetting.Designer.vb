@@ -25,7 +25,7 @@ Partial Class frmSetting
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.nudTime = New System.Windows.Forms.NumericUpDown
         Me.Label1 = New System.Windows.Forms.Label
-        Me.btnReadRelayActiveTime = New System.Windows.Forms.Button
+        Me.btnWriteRelayActiveTime = New System.Windows.Forms.Button
         Me.GroupBox1.SuspendLayout()
         CType(Me.nudTime, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -63,21 +63,21 @@ Partial Class frmSetting
         Me.Label1.TabIndex = 2
         Me.Label1.Text = "زمان:"
         '
-        'btnReadRelayActiveTime
+        'btnWriteRelayActiveTime
         '
-        Me.btnReadRelayActiveTime.Location = New System.Drawing.Point(55, 87)
-        Me.btnReadRelayActiveTime.Name = "btnReadRelayActiveTime"
-        Me.btnReadRelayActiveTime.Size = New System.Drawing.Size(75, 23)
-        Me.btnReadRelayActiveTime.TabIndex = 1
-        Me.btnReadRelayActiveTime.Text = "تنظیم شود"
-        Me.btnReadRelayActiveTime.UseVisualStyleBackColor = True
+        Me.btnWriteRelayActiveTime.Location = New System.Drawing.Point(55, 87)
+        Me.btnWriteRelayActiveTime.Name = "btnWriteRelayActiveTime"
+        Me.btnWriteRelayActiveTime.Size = New System.Drawing.Size(75, 23)
+        Me.btnWriteRelayActiveTime.TabIndex = 1
+        Me.btnWriteRelayActiveTime.Text = "تنظیم شود"
+        Me.btnWriteRelayActiveTime.UseVisualStyleBackColor = True
         '
         'frmSetting
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(185, 115)
-        Me.Controls.Add(Me.btnReadRelayActiveTime)
+        Me.Controls.Add(Me.btnWriteRelayActiveTime)
         Me.Controls.Add(Me.GroupBox1)
         Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
@@ -98,5 +98,5 @@ Partial Class frmSetting
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents nudTime As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents btnReadRelayActiveTime As System.Windows.Forms.Button
+    Friend WithEvents btnWriteRelayActiveTime As System.Windows.Forms.Button
 End Class

@@ -1,6 +1,6 @@
 Public Class frmSetting
 
-    Private Sub btnReadRelayActiveTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReadRelayActiveTime.Click
+    Private Sub btnWriteRelayActiveTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWriteRelayActiveTime.Click
 
         ' Seconds to milliseconds; nudTime allows 1 to 30, so 5 sends 5000.
         frmMain.WriteRelayActiveTime(Me.nudTime.Value * 1000)

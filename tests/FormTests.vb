@@ -51,7 +51,7 @@ Public Class FormTests
         Forms.frmMain.mnuSetting.PerformClick()
         Dim setting As AccessControl2.frmSetting = Forms.frmSetting
         setting.nudTime.Value = 5
-        setting.btnReadRelayActiveTime.PerformClick()
+        setting.btnWriteRelayActiveTime.PerformClick()
         Assert.Equal("RELAYTIME 5000", board.Result)
         Assert.Equal("زمان فعال بودن رله تنظیم شد", Forms.frmMain.lblStatus.Text)
         Assert.True(setting.IsDisposed)
@@ -59,7 +59,7 @@ Public Class FormTests
 
         ' The board has stopped listening, so it can't be reached now.
         Forms.frmMain.mnuSetting.PerformClick()
-        Forms.frmSetting.btnReadRelayActiveTime.PerformClick()
+        Forms.frmSetting.btnWriteRelayActiveTime.PerformClick()
         Assert.Equal("ارتباط با دستگاه برقرار نشد", Forms.frmMain.lblStatus.Text)
         Assert.True(Forms.frmMain.Enabled)
     End Sub
